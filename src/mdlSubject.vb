@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Module mdlSubject
+Public Module mdlSubject
     '問題コード 科目
     Public Const pb_csSubjectCode As String = "Y2"
     Public Const pb_csSubjectNameJP As String = "物理／地学／理科総合A・B"
